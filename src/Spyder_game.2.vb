@@ -1,4 +1,0 @@
-Partial Public Class Spyder_game
-    Inherits System.Windows.Forms.Form
-
-End Class
