@@ -328,6 +328,15 @@ Partial Public Class Spyder_game
 
     End Sub
 
+    ''' <summary>
+    ''' Moves both zombies once a tick. A destroyed zombie's panel is disabled, and it is left alone
+    ''' from then on, so it is counted in intEnemeysDestroyed only once.
+    ''' </summary>
+    Private Sub espyders_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles espyders.Tick
+        If ze1pnl.Enabled Then enemy1()
+        If ze2pnl.Enabled Then enemy2()
+    End Sub
+
 #End Region
 
 #Region "enemy 1"
@@ -576,6 +585,103 @@ Partial Public Class Spyder_game
         End If
     End Sub
 
+    ''' <summary>
+    ''' Zombie 2 does what enemy1 does for zombie 1, on its own fields. It has no fifth frame, so
+    ''' level 3 leaves its frame as it is.
+    ''' </summary>
+    Private Sub enemy2()
+
+        If Val(ax.Text) > ze2x1 And Val(ax.Text) < ze2x1 + 15 And Val(ay.Text) >= ze2y1 And Val(ay.Text) <= ze2y1 + 15 Then
+            zehealth2 = zehealth2 - 10
+        End If
+        If zehealth2 <= 0 Then
+            ze2pnl.Enabled = False
+            ze2pnl.Visible = False
+            ze2x1 = 1001
+            ze2y1 = 1001
+        End If
+        '--- move enemy 2----
+        ze2p1 = Int((4 * Rnd()) + 1)
+        If ze2p1 = 1 Then
+            ze2x1 = ze2x1 + 5
+            enemy2Border()
+            If zeflag2 = True Then
+                ze2x1 = ze2x1 - 5
+            End If
+        End If
+        If ze2p1 = 2 Then
+            ze2x1 = ze2x1 - 5
+            enemy2Border()
+            If zeflag2 = True Then
+                ze2x1 = ze2x1 + 5
+            End If
+        End If
+
+        If ze2p1 = 3 Then
+            ze2y1 = ze2y1 + 5
+            enemy2Border()
+            If zeflag2 = True Then
+                ze2y1 = ze2y1 - 5
+            End If
+        End If
+        If ze2p1 = 4 Then
+            ze2y1 = ze2y1 - 5
+            enemy2Border()
+            If zeflag2 = True Then
+                ze2y1 = ze2y1 + 5
+            End If
+        End If
+        ' Level 2 cycles frames 3 and 4, as for zombie 1.
+        If Val(txtlvl1t3.Text) = 2 Then
+            ze2p2 = ze2p2 + 1
+            If ze2p2 > 4 Then ze2p2 = 3
+        End If
+
+        If ze2p2 = 1 Then
+            ze2pic1.Visible = True
+            ze2pic2.Visible = False
+            ze2pic3.Visible = False
+            ze2pic4.Visible = False
+        End If
+        If ze2p2 = 2 Then
+            ze2pic2.Visible = True
+            ze2pic1.Visible = False
+            ze2pic3.Visible = False
+            ze2pic4.Visible = False
+        End If
+        If ze2p2 = 3 Then
+            ze2pic3.Visible = True
+            ze2pic1.Visible = False
+            ze2pic2.Visible = False
+            ze2pic4.Visible = False
+        End If
+        If ze2p2 = 4 Then
+            ze2pic4.Visible = True
+            ze2pic1.Visible = False
+            ze2pic2.Visible = False
+            ze2pic3.Visible = False
+        End If
+        zeflag2 = False
+        ze2pnl.Location = New Point(ze2x1, ze2y1)
+
+        If Val(ax.Text) > ze2x1 - 20 And Val(ax.Text) < ze2x1 + 20 And Val(ay.Text) >= ze2y1 - 20 And Val(ay.Text) <= ze2y1 + 20 Then
+            zehealth2 = zehealth2 - 10
+        End If
+        If zehealth2 <= 0 Then
+            ze2pnl.Enabled = False
+            ze2pnl.Visible = False
+            ze2x1 = 1001
+            ze2y1 = 1001
+            intEnemeysDestroyed.Text = Val(intEnemeysDestroyed.Text) + 1
+        End If
+    End Sub
+
+    Private Sub ze2pnl_Locationcanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ze2pnl.LocationChanged
+        ze2pic1.Location = New Point(0, 0)
+        ze2pic2.Location = New Point(0, 0)
+        ze2pic3.Location = New Point(0, 0)
+        ze2pic4.Location = New Point(0, 0)
+    End Sub
 
 #End Region
 End Class
