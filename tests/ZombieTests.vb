@@ -5,7 +5,7 @@ Public Class ZombieTests
         Type("3")
     End Sub
 
-    ''' <summary>Each zombie's name prefix for its x, y, direction and health fields, and its panel.</summary>
+    ''' <summary>Each zombie's x, y, direction and health field names, and its panel.</summary>
     Private Function Zombies() As Object()()
         Return {New Object() {"zex1", "zey1", "ze1p1", "zehealth1", g.ze1pnl},
                 New Object() {"ze2x1", "ze2y1", "ze2p1", "zehealth2", g.ze2pnl}}
