@@ -251,7 +251,7 @@ Partial Public Class Spyder_game
             flag = True
         End If
 
-        If Val(X.Text) >= 921 And Val(X.Text) <= 970 And Val(Y.Text) >= 295 And Val(Y.Text) <= 300 Then
+        If Val(X.Text) >= 921 And Val(X.Text) <= 970 And Val(Y.Text) >= 296 And Val(Y.Text) <= 300 Then
             ' ctr1st is True only when the player steps into a different zone. Staying inside the
             ' exit square keeps map_location unchanged, so the enemies are not reset again on
             ' every move.

@@ -69,6 +69,8 @@ Public Class SpyderTests
         Assert.True(g.Area1.Visible And g.Area3a.Visible And Not g.Area2.Visible)
         Assert.Equal({910, 175, 10}, {GetField("zex1"), GetField("zey1"), GetField("zehealth1")})
         SetField("zehealth1", 3)
+        ' A step along Y = 295, where the zone 1 and zone 2 squares meet, stays in zone 2.
+        Type("6")
         Type("8")
         Assert.Equal(3, GetField("zehealth1"))
 
