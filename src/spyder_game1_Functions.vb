@@ -457,10 +457,10 @@ Partial Public Class Spyder_game
         ElseIf Val(txtlvl1t3.Text) = 2 Then
             ctr1 = 4
             ctr2 = 3
-            ze1p2 = ze1p2 + 1
-            If ze1p2 > ctr1 Then ze1p2 = ctr2
-            Label1.Text = ze1p2
         End If
+        ze1p2 = ze1p2 + 1
+        If ze1p2 > ctr1 Then ze1p2 = ctr2
+        Label1.Text = ze1p2
 
         ' Level 3 shows only ze1pic5, whatever ze1p2 holds.
         If Val(txtlvl1t3.Text) = 3 Then
@@ -631,8 +631,11 @@ Partial Public Class Spyder_game
                 ze2y1 = ze2y1 + 5
             End If
         End If
-        ' Level 2 cycles frames 3 and 4, as for zombie 1.
-        If Val(txtlvl1t3.Text) = 2 Then
+        ' Level 1 cycles frames 1 and 2, and level 2 frames 3 and 4, as for zombie 1.
+        If Val(txtlvl1t3.Text) = 1 Then
+            ze2p2 = ze2p2 + 1
+            If ze2p2 > 2 Then ze2p2 = 1
+        ElseIf Val(txtlvl1t3.Text) = 2 Then
             ze2p2 = ze2p2 + 1
             If ze2p2 > 4 Then ze2p2 = 3
         End If
