@@ -147,7 +147,7 @@ Partial Public Class Spyder_game
         If Health <= 0 Then
             If numlife = 1 Then
                 picLife1.Visible = False
-                Health = 11
+                Health = 10
             End If
             If numlife = 2 Then
                 picLife2.Visible = False
