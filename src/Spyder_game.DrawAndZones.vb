@@ -178,7 +178,7 @@ Partial Public Class Spyder_game
         Draw.Enabled = False
     End Sub
 
-    Private Sub pnlSpyder_Locationcanged(ByVal sender As System.Object, ByVal e As PaintEventArgs) Handles pnlSpyder.Paint
+    Private Sub pnlSpyder_Paint(ByVal sender As System.Object, ByVal e As PaintEventArgs) Handles pnlSpyder.Paint
         ' All twelve frames are stacked at the panel origin on every paint. Only Visible decides
         ' which one is seen, so every frame must share this point.
         pic1.Location = New System.Drawing.Point(0, 0)

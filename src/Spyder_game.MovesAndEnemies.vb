@@ -514,7 +514,7 @@ Partial Public Class Spyder_game
         End If
     End Sub
 
-    Private Sub ze1pnl_Locationcanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ze1pnl.LocationChanged
+    Private Sub ze1pnl_LocationChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ze1pnl.LocationChanged
         ' Whenever the panel moves, its frames are put back at the panel's own origin, so all of
         ' them share the panel's position.
         ze1pic1.Location = New Point(0, 0)
@@ -679,7 +679,7 @@ Partial Public Class Spyder_game
         End If
     End Sub
 
-    Private Sub ze2pnl_Locationcanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ze2pnl.LocationChanged
+    Private Sub ze2pnl_LocationChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ze2pnl.LocationChanged
         ze2pic1.Location = New Point(0, 0)
         ze2pic2.Location = New Point(0, 0)
         ze2pic3.Location = New Point(0, 0)
