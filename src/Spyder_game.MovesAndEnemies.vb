@@ -1,17 +1,6 @@
 Partial Public Class Spyder_game
     Inherits System.Windows.Forms.Form
 
-#Region "Module Level Variable Declarations"
-    'move spyder around
-    'draw spyder
-    'create damage printer
-    'border define
-    'attack1
-    'aI
-    'enemy
-    'zombie
-#End Region
-
 #Region "Move Character"
 
     ''' <summary>
