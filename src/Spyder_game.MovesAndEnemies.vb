@@ -118,7 +118,6 @@ Partial Public Class Spyder_game
             damage = True
             lblDamagetrue.Text = damage
             Damagetime.Enabled = True
-            lblDamagetrue.Text = damage
         End If
 
         '--- enemy2--
@@ -127,7 +126,6 @@ Partial Public Class Spyder_game
             damage = True
             lblDamagetrue.Text = damage
             Damagetime.Enabled = True
-            lblDamagetrue.Text = damage
         End If
 
         lblintHealth.Text = Health
