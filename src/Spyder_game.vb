@@ -925,8 +925,8 @@ Partial Public Class Spyder_game
     ''' No initializer, so it starts at the Integer default of 0, unlike ctr1, which starts at 1.
     ''' </summary>
     Private ctr2 As Integer
-    Private zf As Integer 'zf= zombie flag
-    Private Ep As Integer 'ep= enemy picture(for picture box#s)
+    Private zf As Integer 'zf= wanderer frame (xpic1 or xpic2)
+    Private Ep As Integer 'ep= wanderers' step direction, 1 to 4
     Private Ex As Integer = 220
     Private Ey As Integer = 220
     Private E2x As Integer = 50
